@@ -177,8 +177,12 @@ Public Class MainForm
 
     Private Sub ReduceMemory()
         Dim MyProcess As Process = Process.GetCurrentProcess()
-        MyProcess.MinWorkingSet = New IntPtr(5)
-        MyProcess.MinWorkingSet = New IntPtr(5)
+        Try
+            MyProcess.MinWorkingSet = New IntPtr(5)
+            MyProcess.MinWorkingSet = New IntPtr(5)
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     ''' <summary>
@@ -383,8 +387,8 @@ Public Class MainForm
                 ElseIf Setting_Run = "21" Or Setting_Run = "22" Or Setting_Run = "23" Then
                     ' The form leaves the taskbar and only the tray icon remains. The Show menu
                     ' item and a double-click on the icon undo all three steps.
-                    Me.Hide()
                     Me.ShowInTaskbar = False
+                    Me.Hide()
                     NotifyIconX.Visible = True
                 End If
             Else
@@ -464,8 +468,8 @@ Public Class MainForm
             If Setting_Run = "11" Or Setting_Run = "21" Or Setting_Run = "31" Then
                 Me.Close()
             ElseIf Setting_Run = "12" Or Setting_Run = "22" Or Setting_Run = "32" Then
-                Me.Hide()
                 Me.ShowInTaskbar = False
+                Me.Hide()
                 NotifyIconX.Visible = True
             End If
         Catch ex As Exception
@@ -500,8 +504,8 @@ Public Class MainForm
             If Setting_Run = "11" Or Setting_Run = "21" Or Setting_Run = "31" Then
                 Me.Close()
             ElseIf Setting_Run = "12" Or Setting_Run = "22" Or Setting_Run = "32" Then
-                Me.Hide()
                 Me.ShowInTaskbar = False
+                Me.Hide()
                 NotifyIconX.Visible = True
             End If
         Catch ex As Exception
@@ -517,6 +521,7 @@ Public Class MainForm
     End Sub
 
     Private Sub ToolStripMenuItem_Notify_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_Notify_Exit.Click
+        NotifyIconX.Visible = False
         Me.Close()
     End Sub
 
