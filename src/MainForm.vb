@@ -11,6 +11,10 @@ Public Class MainForm
     ''' </summary>
     Public Setting_Run As String
 
+    ' Under Mono a new window handle, as a ShowInTaskbar change makes, raises Load again; only the
+    ' first Load reads LXcmd.db, so hiding to the tray keeps what was changed since.
+    Private Loaded As Boolean
+
     ''' <summary>
     ''' Rebuilds the switch string from the checkboxes only. Edits to the text boxes do not call
     ''' this, so the launch, save and shortcut paths call it again before reading TextPrefixes.
@@ -191,6 +195,8 @@ Public Class MainForm
     ''' or unreadable file is ignored and leaves the list empty.
     ''' </summary>
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Loaded Then Exit Sub
+        Loaded = True
         ListViewXX.Items.Clear()
         Try
             Dim LoadFile As New StreamReader("LXcmd.db")
