@@ -232,11 +232,12 @@ Public Class JobTests
                  f.ListViewXX.Items(2).Selected = True
                  f.Setting_Run = "12"
                  f.ToolStripMenuItem_Run.PerformClick()
-                 Assert.Equal({False, False, True}, {f.Visible, f.ShowInTaskbar, f.NotifyIconX.Visible})
+                 Assert.Equal({False, False, True}, {OnScreen(f), f.ShowInTaskbar, f.NotifyIconX.Visible})
                  f.ToolStripMenuItem_Notify_Show.PerformClick()
-                 Assert.Equal({True, True, False}, {f.Visible, f.ShowInTaskbar, f.NotifyIconX.Visible})
+                 Assert.Equal({True, True, False}, {OnScreen(f), f.ShowInTaskbar, f.NotifyIconX.Visible})
+                 f.ToolStripMenuItem_Run.PerformClick()
                  f.ToolStripMenuItem_Notify_Exit.PerformClick()
-                 Assert.True(f.IsDisposed)
+                 Assert.Equal({True, False}, {f.IsDisposed, f.NotifyIconX.Visible})
                  Dim saved = File.ReadAllLines("LXcmd.db")
                  Assert.Equal({"12", "丙"}, {saved(0), saved(7)})
              End Sub, Lxcmd)

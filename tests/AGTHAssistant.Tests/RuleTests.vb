@@ -55,7 +55,7 @@ Public Class RuleTests
                          Assert.True(f.IsDisposed)
                          Assert.Equal("13", File.ReadAllLines("LXcmd.db")(0))
                      Else
-                         Assert.Equal({False, False, True}, {f.Visible, f.ShowInTaskbar, f.NotifyIconX.Visible})
+                         Assert.Equal({False, False, True}, {OnScreen(f), f.ShowInTaskbar, f.NotifyIconX.Visible})
                      End If
                  End Sub)
         Next

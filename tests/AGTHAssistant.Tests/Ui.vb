@@ -99,6 +99,13 @@ Public Module Ui
                End Sub
     End Function
 
+    ''' <summary>Whether the form's window is mapped on the screen, which Form.Visible doesn't always tell under Mono.</summary>
+    Public Function OnScreen(ByVal f As Form) As Boolean
+        Pump(200)
+        Dim xplat = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Return CBool(xplat.GetMethod("IsVisible", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).Invoke(Nothing, {f.Handle}))
+    End Function
+
     ''' <summary>Runs the message loop for ms milliseconds.</summary>
     Public Sub Pump(ByVal ms As Integer)
         Dim until = DateTime.Now.AddMilliseconds(ms)
