@@ -440,10 +440,10 @@ Public Class MainForm
                 sCmd = " " & TextPrefixes.Text & " " & TextCode.Text & " " & """" & TextGameLocation.Text & """"
             End If
 
-            ' The dialog result is not checked. Any exception while creating or saving the
+            ' Cancelling the dialog writes nothing. Any exception while creating or saving the
             ' shortcut ends the handler without a message.
             Try
-                SaveFileDialoglnk.ShowDialog()
+                If SaveFileDialoglnk.ShowDialog <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                 ' Late-bound WScript.Shell COM object; the members below are resolved at run time.
                 Dim WshShell As Object = CreateObject("WScript.Shell")
                 Dim oShortcut As Object = WshShell.CreateShortcut(SaveFileDialoglnk.FileName)

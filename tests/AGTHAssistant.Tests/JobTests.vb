@@ -121,6 +121,10 @@ Public Class JobTests
                  Answer(Enter(lnk))
                  f.cmdShortcut.PerformClick()
                  Assert.Equal({"TargetPath=" & Agth, "Arguments=  /T /HA8@41B010 ""/g/x.exe""", "IconLocation=/g/x.exe", "WindowStyle=1"}, File.ReadAllLines(lnk))
+                 f.Check_NX.Checked = True
+                 Answer(Enter(lnk, ok:=False))
+                 f.cmdShortcut.PerformClick()
+                 Assert.Equal("Arguments=  /T /HA8@41B010 ""/g/x.exe""", File.ReadAllLines(lnk)(1))
              End Sub)
     End Sub
 
