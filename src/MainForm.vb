@@ -145,37 +145,37 @@ Public Class MainForm
         TextGameLocation.Text = ""
         TextPrefixes.Text = ""
         TextCode.Text = ""
-        Check_L.Checked = 0
+        Check_L.Checked = False
         TextBox_L.Text = "411"
-        Check_R.Checked = 0
+        Check_R.Checked = False
         TextBox_R.Text = "411"
-        Check_C.Checked = 0
+        Check_C.Checked = False
         TextBox_C.Text = "150"
-        Check_KS.Checked = 0
+        Check_KS.Checked = False
         TextBox_KS.Text = "1"
-        Check_KF.Checked = 0
+        Check_KF.Checked = False
         TextBox_KF0.Text = "32"
         TextBox_KF1.Text = "16"
-        Check_P.Checked = 0
+        Check_P.Checked = False
         TextBox_P.Text = "{process_id|Nprocess_name}"
-        Check_T.Checked = 0
-        Check_NX.Checked = 0
-        Check_X.Checked = 0
+        Check_T.Checked = False
+        Check_NX.Checked = False
+        Check_X.Checked = False
         TextBox_X.Text = "1"
-        Check_NH.Checked = 0
-        Check_B.Checked = 0
+        Check_NH.Checked = False
+        Check_B.Checked = False
         TextBox_B0.Text = "4"
         TextBox_B1.Text = "24"
         TextBox_B2.Text = "1000"
-        Check_W.Checked = 0
+        Check_W.Checked = False
         TextBox_W0.Text = "0"
         TextBox_W1.Text = "any"
-        Check_V.Checked = 0
-        Check_NS.Checked = 0
-        Check_NF.Checked = 0
-        Check_NC.Checked = 0
-        Check_NJ.Checked = 0
-        Check_S.Checked = 0
+        Check_V.Checked = False
+        Check_NS.Checked = False
+        Check_NF.Checked = False
+        Check_NC.Checked = False
+        Check_NJ.Checked = False
+        Check_S.Checked = False
         TextBox_S.Text = "127.0.0.1"
     End Sub
 
@@ -263,14 +263,14 @@ Public Class MainForm
         ' Unchecking the other box raises its own CheckedChanged, which rebuilds the string a
         ' second time. The end result is the same.
         If Check_L.Checked = True And Check_R.Checked = True Then
-            Check_R.Checked = 0
+            Check_R.Checked = False
         End If
         CheckChecked()
     End Sub
 
     Private Sub Check_R_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_R.CheckedChanged
         If Check_L.Checked = True And Check_R.Checked = True Then
-            Check_L.Checked = 0
+            Check_L.Checked = False
         End If
         CheckChecked()
     End Sub
