@@ -485,9 +485,8 @@ Public Class MainForm
 
     Private Sub ToolStripMenuItem_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_Delete.Click
         Try
-            Dim iChk As Integer = CInt(MsgBox("删除后此命令行记录将丢失，确认要删除吗？", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "确认对话框"))
-            ' MsgBox returns 1 when OK is chosen.
-            If iChk = 1 Then
+            Dim iChk As MsgBoxResult = MsgBox("删除后此命令行记录将丢失，确认要删除吗？", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "确认对话框")
+            If iChk = MsgBoxResult.Ok Then
                 ' MultiSelect is off, so index 0 is the only selection.
                 Dim iIndex As Integer = ListViewXX.SelectedIndices(0)
                 ListViewXX.Items.RemoveAt(iIndex)
@@ -498,8 +497,8 @@ Public Class MainForm
     End Sub
 
     Private Sub ToolStripMenuItem_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_Clear.Click
-        Dim iChk As Integer = CInt(MsgBox("清空后所有命令行记录都将丢失，确认要清空吗？", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "确认对话框"))
-        If iChk = 1 Then
+        Dim iChk As MsgBoxResult = MsgBox("清空后所有命令行记录都将丢失，确认要清空吗？", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "确认对话框")
+        If iChk = MsgBoxResult.Ok Then
             ListViewXX.Items.Clear()
         End If
     End Sub
