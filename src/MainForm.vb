@@ -183,7 +183,6 @@ Public Class MainForm
         Dim MyProcess As Process = Process.GetCurrentProcess()
         Try
             MyProcess.MinWorkingSet = New IntPtr(5)
-            MyProcess.MinWorkingSet = New IntPtr(5)
         Catch ex As Exception
 
         End Try
